@@ -236,10 +236,11 @@ Partial Class Frm_Myst
         Me.LblFeedback.BackColor = System.Drawing.Color.NavajoWhite
         Me.LblFeedback.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.TableLayoutPanel1.SetColumnSpan(Me.LblFeedback, 3)
-        Me.LblFeedback.Dock = System.Windows.Forms.DockStyle.Bottom
+        Me.LblFeedback.Anchor = CType(((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left) Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
         Me.LblFeedback.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.LblFeedback.Location = New System.Drawing.Point(10, 54)
         Me.LblFeedback.Margin = New System.Windows.Forms.Padding(10, 0, 10, 20)
+        Me.LblFeedback.MinimumSize = New System.Drawing.Size(0, 26)
         Me.LblFeedback.Name = "LblFeedback"
         Me.LblFeedback.Size = New System.Drawing.Size(490, 26)
         Me.LblFeedback.TabIndex = 13
