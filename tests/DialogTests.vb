@@ -39,6 +39,7 @@ Public Class DialogTests
     <Fact>
     Public Sub Settings_dialog_sets_GiveUp_and_AfficheSoluce()
         Dim giveUp As Decimal = NbMyst.My.Settings.GiveUp
+        Dim soluce As Boolean = NbMyst.My.Settings.AfficheSoluce
         Dim game As Frm_Myst = Start()
         Try
             WhenOpen("Réglages", Sub(f)
@@ -53,7 +54,7 @@ Public Class DialogTests
         Finally
             ' Module1 copies these once for the whole run: the other tests need them as they were.
             NbMyst.My.Settings.GiveUp = giveUp
-            NbMyst.My.Settings.AfficheSoluce = True
+            NbMyst.My.Settings.AfficheSoluce = soluce
             game.Close()
         End Try
     End Sub
