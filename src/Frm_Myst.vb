@@ -57,8 +57,8 @@ Public Class Frm_Myst
         Else
             Call MinMaxFromRadioButtons()
         End If
-        ' Writing formatted text raises the TextChanged handlers, so the grouped digits from
-        ' FormatNumber must parse back under AllowThousands.
+        ' The Min box parses its text on TextChanged and the Max box when it is validated, so the
+        ' grouped digits from FormatNumber must parse back under AllowThousands.
         Call AfficheMinMax()
     End Sub
 
@@ -201,7 +201,7 @@ Public Class Frm_Myst
     End Sub
 
     Private Sub BtnProposer_Click(sender As Object, e As EventArgs) Handles BtnProposer.Click
-        If TxtBxProposition.Text <> "" Then
+        If IsNumeric(TxtBxProposition.Text) Then
             iGuessCount += 1
             ' Both conditions are evaluated on every guess, and the button is hidden again on any
             ' guess where they do not hold.
@@ -250,7 +250,13 @@ Public Class Frm_Myst
                     Call Recommencer()
                 End If
             Else ' Entier
-                nbreProposeEntier = CInt(TxtBxProposition.Text)
+                Try
+                    nbreProposeEntier = CInt(TxtBxProposition.Text)
+                Catch ex As OverflowException
+                    MsgBox("Problème avec la conversion du nombre proposé." & vbCrLf & ex.Message)
+                    iGuessCount -= 1
+                    Exit Sub
+                End Try
                 If nbreProposeEntier < iTargetNumber Then
                     PlaySoundPerdu()
                     LblFeedback.Text = "Ton nombre est trop petit."
@@ -365,7 +371,7 @@ Public Class Frm_Myst
         End If
     End Sub
     Private Sub CheckBoxChoixBornes_CheckedChanged(sender As Object, e As EventArgs) Handles CheckBoxChoixBornes.CheckedChanged
-        ' The current bounds are copied into the boxes, which raises TextChanged and parses them
+        ' The current bounds are copied into the boxes, which raises TextChanged and parses min
         ' again.
         If CheckBoxChoixBornes.Checked Then
             hideRadioBtn()
@@ -401,17 +407,17 @@ Public Class Frm_Myst
         If max <= min Then
             min = max - 1
             MessageBox.Show("Attention le maximum doit être supérieur au minimum.", "ATTENTION", MessageBoxButtons.OK, MessageBoxIcon.Error)
-            ' Setting these texts raises the TextChanged handlers, which parse the values again
-            ' and call VerifMax. The check then passes, so it does not loop.
+            ' Setting the Min text raises its TextChanged handler, which parses it again and calls
+            ' VerifMax. The check then passes, so it does not loop.
             ExtendedTextboxMin.Text = min.ToString
             ExtendedTextboxMax.Text = max.ToString
         End If
     End Sub
 
     ''' <summary>
-    ''' This runs on every keystroke, so a bound typed digit by digit can trip VerifMax midway. With
-    ''' min 20, typing "50" first gives max 5, and min becomes 4. Empty or non-numeric text leaves
-    ''' min unchanged.
+    ''' This runs on every keystroke. The max is read only once it is validated, when its box is left,
+    ''' so a max typed digit by digit does not trip VerifMax midway. Empty or non-numeric text leaves
+    ''' the bound unchanged.
     ''' </summary>
     Private Sub ExtendedTextboxMin_TextChanged(sender As Object, e As EventArgs) Handles ExtendedTextboxMin.TextChanged
         If Not String.IsNullOrEmpty(ExtendedTextboxMin.Text) AndAlso IsNumeric(ExtendedTextboxMin.Text) Then
@@ -425,7 +431,7 @@ Public Class Frm_Myst
         End If
     End Sub
 
-    Private Sub ExtendedTextboxMax_TextChanged(sender As Object, e As EventArgs) Handles ExtendedTextboxMax.TextChanged
+    Private Sub ExtendedTextboxMax_Validated(sender As Object, e As EventArgs) Handles ExtendedTextboxMax.Validated
         If Not String.IsNullOrEmpty(ExtendedTextboxMax.Text) AndAlso IsNumeric(ExtendedTextboxMax.Text) Then
             Try
                 max = Integer.Parse(ExtendedTextboxMax.Text, Globalization.NumberStyles.AllowThousands)

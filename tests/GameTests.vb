@@ -40,13 +40,17 @@ Public Class GameTests
         Assert.False(game.RadioButton1.Visible)
         Assert.True(game.PanelChoixBornes.Enabled)
         game.ExtendedTextboxMax.Text = "50"
+        Raise(game.ExtendedTextboxMax, "OnValidated", EventArgs.Empty)
         game.ExtendedTextboxMin.Text = "30"
         Dim warned As Boolean
         WhenOpen("ATTENTION", Sub(f)
                                   warned = True
                                   f.DialogResult = DialogResult.OK
                               End Sub)
+        ' Max is typed digit by digit and checked only when it is left: "1" alone does not lower min.
+        game.ExtendedTextboxMax.Text = "1"
         game.ExtendedTextboxMax.Text = "10"
+        Raise(game.ExtendedTextboxMax, "OnValidated", EventArgs.Empty)
         Assert.True(warned)
         Assert.Equal("9", game.ExtendedTextboxMin.Text)
         Assert.InRange(Draw(game), 9, 10)
@@ -88,12 +92,22 @@ Public Class GameTests
         Assert.Equal("Ton nombre est trop grand.", Guess(game, CStr(target + 1)))
         ' An empty box is no guess.
         Assert.Equal("Ton nombre est trop grand.", Guess(game, ""))
+        ' A pasted number beyond Integer is refused with a message, and is no guess either.
+        Dim refused As Boolean
+        WhenOpen("NbMyst", Sub(f)
+                               refused = True
+                               f.Close()
+                           End Sub)
+        Assert.Equal("Ton nombre est trop grand.", Guess(game, "9e9"))
+        Assert.True(refused)
         Assert.Equal("Bravo, tu as gagné en 3 coups!", Win(game, CStr(target), DialogResult.Yes))
 
         game.RadioButton7.PerformClick()
         game.Btn_Genere.PerformClick()
         Dim decimalTarget As Double = CDbl(game.LblCheatDeci.Text)
         Assert.Equal("Ton nombre est trop petit.", Guess(game, CStr(decimalTarget - 0.001)))
+        ' Text that is no number, pasted or a lone separator, is no guess.
+        Assert.Equal("Ton nombre est trop petit.", Guess(game, "abc"))
         Assert.Equal("Bravo, tu as gagné en 2 coups!", Win(game, CStr(decimalTarget), DialogResult.Yes))
         game.Close()
     End Sub
