@@ -14,7 +14,7 @@ Public Class Frm_Myst
     ''' This is the separator of the installed UI culture, and it is used only for the message in
     ''' LblDeciSeparator.
     ''' </summary>
-    Dim s As String = My.Computer.Info.InstalledUICulture.NumberFormat.NumberDecimalSeparator
+    Dim sDecimalSeparator As String = My.Computer.Info.InstalledUICulture.NumberFormat.NumberDecimalSeparator
     Dim objRandom As New System.Random()
 
     Private Sub Frm_myst_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -103,12 +103,12 @@ Public Class Frm_Myst
 
     Private Function DeciSeparation() As String
         Dim message As String
-        If s = "," Then
+        If sDecimalSeparator = "," Then
             message = "Le séparateur décimal est la virgule."
-        ElseIf s = "." Then
+        ElseIf sDecimalSeparator = "." Then
             message = "Le séparateur décimal est le point."
         Else
-            message = s  ' Dans le cas où la config est bizarre (rare)
+            message = sDecimalSeparator  ' Dans le cas où la config est bizarre (rare)
         End If
         Return message
     End Function
