@@ -8,7 +8,6 @@ Public Class Frm_Myst
     Dim iGuessCount As Integer
     Dim iTotalGuessCount As Integer
     Dim nbreDePartie As Integer
-    Dim score As Double
     Dim sInput As String
     ''' <summary>
     ''' This is the separator of the installed UI culture, and it is used only for the message in
@@ -97,8 +96,7 @@ Public Class Frm_Myst
     Private Function MoyScore() As Double
         ' Integer / Integer gives a Double in VB. Math.Round rounds halves to even: 7 guesses over
         ' 2 games gives 3.5, shown as 4, but 5 over 2 gives 2.5, shown as 2.
-        score = iTotalGuessCount / nbreDePartie
-        Return Math.Round(score)
+        Return Math.Round(iTotalGuessCount / nbreDePartie)
     End Function
 
     Private Function DeciSeparation() As String
