@@ -13,7 +13,6 @@ Public Class Frm_Regles
             Return
         End If
         My.Settings.AfficheRegles = True
-        Return
     End Sub
 
     Private Sub Frm_Regles_Load(sender As Object, e As EventArgs) Handles MyBase.Load
